@@ -673,6 +673,36 @@ Partial Public Class Form1
         TabPage5.Text = SubF05
     End Sub
 
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        設定読込()
+        タブ設定()
+
+        MainNo = 1
+        顧客リスト(1, 0)
+
+        MainNo = 1
+        顧客リスト(2, 0)
+
+        MainNo = 1
+        顧客リスト(3, 0)
+
+        MainNo = 1
+        顧客リスト(4, 0)
+
+        MainNo = 1
+        顧客リスト(5, 0)
+    End Sub
+
+    ''' <summary>
+    ''' Hides the four panels, so the caller shows the one it wants.
+    ''' </summary>
+    Private Sub vsb()
+        atesaki.Visible = False
+        sentaku.Visible = False
+        shinki.Visible = False
+        settei.Visible = False
+    End Sub
+
 
     Private Sub Labeltugi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labeltugi.Click
         ' Next page is one past the number shown in lp01, and 顧客リスト wraps a page past the last
