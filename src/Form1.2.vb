@@ -48,24 +48,24 @@ Partial Public Class Form1
     ''' <summary>
     ''' Each label passes its text as the client name, in category 5.
     ''' </summary>
-    Private Sub Label5103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label5103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5103.Click
         宛先読込(Label5103.Text, 5)
 
     End Sub
 
-    Private Sub Label5104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label5104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5104.Click
         宛先読込(Label5104.Text, 5)
     End Sub
 
-    Private Sub Label5105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label5105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5105.Click
         宛先読込(Label5105.Text, 5)
     End Sub
 
-    Private Sub Label5106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label5106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5106.Click
         宛先読込(Label5106.Text, 5)
     End Sub
 
-    Private Sub Label5107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label5107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5107.Click
         宛先読込(Label5107.Text, 5)
 
 
@@ -205,12 +205,12 @@ Partial Public Class Form1
         ch = True
     End Sub
 
-    Private Sub TextBox206_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox206_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox206.TextChanged
         ch = True
     End Sub
 
 
-    Private Sub TextBox207_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox207_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox207.TextChanged
         ch = True
     End Sub
 
@@ -579,12 +579,12 @@ Partial Public Class Form1
         ch = True
     End Sub
 
-    Private Sub TextBox0206_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox0206_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox0206.TextChanged
         ch = True
     End Sub
 
 
-    Private Sub TextBox0207_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox0207_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox0207.TextChanged
         ch = True
     End Sub
 
@@ -691,8 +691,8 @@ Partial Public Class Form1
 
         Extxt = -1
         Dim ix002 As Integer
-        ix002 = Fname1.LastIndexOf("\") + 1
-        ' The base name lies between the last backslash and the last dot. For C:\t\見積書.xlsx, ix002
+        ix002 = Math.Max(Fname1.LastIndexOf("\"), Fname1.LastIndexOf("/")) + 1
+        ' The base name lies between the last \ or / and the last dot. For C:\t\見積書.xlsx, ix002
         ' = 5 and ix001 = 9, so the length is 3: "見積書".
         Fname2 = Fname1.Substring(ix002, ix001 - ix002 - 1)
         Fname2 = MainF & "\" & TextBox202.Text & "\" & _
@@ -721,6 +721,45 @@ Partial Public Class Form1
         Clipboard.SetDataObject(TextBox0203.Text, True)
         Process1.StartInfo.FileName = TextBox3124.Text
         Process1.Start()
+    End Sub
+
+    Private Sub Button101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button101.Click
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            TextBox3101.Text = FolderBrowserDialog1.SelectedPath
+            MainF = TextBox3101.Text
+        End If
+    End Sub
+
+    Private Sub Button102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button102.Click
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            TextBox3102.Text = FolderBrowserDialog1.SelectedPath
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Button103 to Button109 pick the template file of 書類1 to 書類7.
+    ''' </summary>
+    Private Sub Button103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button103.Click, Button104.Click, Button105.Click, Button106.Click, Button107.Click, Button108.Click, Button109.Click
+        Dim buttons() As Button = {Button103, Button104, Button105, Button106, Button107, Button108, Button109}
+        Dim boxes() As TextBox = {TextBox3104, TextBox3106, TextBox3108, TextBox3110, TextBox3112, TextBox3114, TextBox3116}
+        OpenFileDialog1.FileName = ""
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            boxes(Array.IndexOf(buttons, sender)).Text = OpenFileDialog1.FileName
+        End If
+    End Sub
+
+    Private Sub Button110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button110.Click
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            TextBox3118.Text = FolderBrowserDialog1.SelectedPath
+        End If
+    End Sub
+
+    Private Sub Button116a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button116a.Click
+        TextBox3124.Text = "http://maps.google.co.jp/maps?hl=ja&tab=wl"
+    End Sub
+
+    Private Sub Button116b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button116b.Click
+        TextBox3124.Text = "http://www.mapfan.com/"
     End Sub
 
     Private Sub Button116c_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button116c.Click
@@ -858,7 +897,7 @@ Partial Public Class Form1
     ''' Writes the choice into the box chosen by No3, then resets No3 and hides the combo, so later
     ''' text changes do nothing.
     ''' </summary>
-    Private Sub ComboBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.TextChanged
         Select Case No3
             Case 1
                 TextBox3119.Text = ComboBox2.Text
@@ -876,7 +915,7 @@ Partial Public Class Form1
         ComboBox2.Visible = False
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         ' MainNo is reset to 1 before each of the five category lists is rebuilt.
         MainNo = 1
         顧客リスト(1, 0)
@@ -898,7 +937,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         MainNo = 1
         顧客リスト(1, 1)
 
@@ -919,12 +958,12 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
         ch = True
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If CheckBox1.Visible = True Then
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        If CheckBox1.Checked = True Then
             DateTimePicker1.Enabled = True
         Else
             DateTimePicker1.Enabled = False
@@ -939,7 +978,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Nothing happens if the file was removed after the list was built.
     ''' </summary>
-    Private Sub ListView1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ListView1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListView1.MouseDoubleClick
         Dim TxEX As String
 
         TxEX = MainF & "\" & TextBox202.Text & "\" & _
@@ -952,7 +991,7 @@ Partial Public Class Form1
         Process1.Start()
     End Sub
 
-    Private Sub ListView2_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ListView2_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListView2.MouseDoubleClick
         Dim TxEX As String
         On Error Resume Next
         TxEX = MainF & "\" & TextBox202.Text & "\" & _

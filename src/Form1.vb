@@ -703,6 +703,36 @@ Partial Public Class Form1
         settei.Visible = False
     End Sub
 
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        vsb()
+        sentaku.Visible = True
+        Label2.Text = "書類の宛先を選んでください。ない場合は新規登録してください。"
+    End Sub
+
+    ''' <summary>
+    ''' The categories that are set are offered, the one of the tab shown chosen. ch2 is set after
+    ''' the panel is shown, so only leaving it with edits asks to save.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        vsb()
+        ComboBox1.Items.Clear()
+        For Each s As String In New String() {SubF01, SubF02, SubF03, SubF04, SubF05}
+            If s <> "" Then ComboBox1.Items.Add(s)
+        Next
+        ComboBox1.Text = TabControl1.SelectedTab.Text
+        shinki.Visible = True
+        ch2 = True
+    End Sub
+
+    ''' <summary>
+    ''' ch2 makes settei_VisibleChanged save and reload the settings when another screen is chosen.
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click, Button204.Click
+        vsb()
+        settei.Visible = True
+        ch2 = True
+    End Sub
+
 
     Private Sub Labeltugi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labeltugi.Click
         ' Next page is one past the number shown in lp01, and 顧客リスト wraps a page past the last
@@ -738,20 +768,20 @@ Partial Public Class Form1
         顧客リスト(3, 0)
     End Sub
 
-    Private Sub Label4401_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label4401_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4401.Click
         MainNo = CDbl(lp04.Text.Substring(0, lp04.Text.IndexOf("/"))) - 1
         顧客リスト(4, 0)
     End Sub
-    Private Sub Label4403_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label4403_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4403.Click
         MainNo = CDbl(lp04.Text.Substring(0, lp04.Text.IndexOf("/"))) + 1
         顧客リスト(4, 0)
     End Sub
 
-    Private Sub Label5401_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label5401_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5401.Click
         MainNo = CDbl(lp05.Text.Substring(0, lp05.Text.IndexOf("/"))) - 1
         顧客リスト(5, 0)
     End Sub
-    Private Sub Label5403_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label5403_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5403.Click
         MainNo = CDbl(lp05.Text.Substring(0, lp05.Text.IndexOf("/"))) + 1
         顧客リスト(5, 0)
     End Sub
@@ -827,32 +857,32 @@ Partial Public Class Form1
         宛先読込(Label3107.Text, 3)
     End Sub
 
-    Private Sub Label4101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label4101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4101.Click
         宛先読込(Label4101.Text, 4)
     End Sub
-    Private Sub Label4102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label4102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4102.Click
         宛先読込(Label4102.Text, 4)
     End Sub
-    Private Sub Label4103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label4103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4103.Click
         宛先読込(Label4103.Text, 4)
     End Sub
-    Private Sub Label4104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label4104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4104.Click
         宛先読込(Label4104.Text, 4)
     End Sub
-    Private Sub Label4105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label4105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4105.Click
         宛先読込(Label4105.Text, 4)
     End Sub
-    Private Sub Label4106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label4106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4106.Click
         宛先読込(Label4106.Text, 4)
     End Sub
     Private Sub Label4107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4107.Click
         宛先読込(Label4107.Text, 4)
     End Sub
 
-    Private Sub Label5101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label5101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5101.Click
         宛先読込(Label5101.Text, 5)
     End Sub
-    Private Sub Label5102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label5102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5102.Click
         宛先読込(Label5102.Text, 5)
     End Sub
 
