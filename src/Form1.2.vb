@@ -151,8 +151,11 @@ Partial Public Class Form1
                                     ' across any number of lines, is taken as the note.
                                     If line.Substring(0, 2) = "備考" Then
                                         TextBox206.Text = line.Substring(3)
-                                        line = reader.ReadToEnd
-                                        TextBox206.Text = TextBox206.Text & vbCrLf & line
+                                        line = TextBox206.Text & vbCrLf & reader.ReadToEnd
+                                        ' The line break that 情報記録 writes after the note ends the
+                                        ' file and is not part of the note.
+                                        If line.EndsWith(vbLf) Then line = line.Remove(line.Length - 1).TrimEnd(ChrW(13))
+                                        TextBox206.Text = line
                                         Exit Do
                                     End If
                                 End If
@@ -303,10 +306,6 @@ Partial Public Class Form1
         If Not Directory.Exists(FN0009) Then
             Directory.CreateDirectory(FN0009)
         End If
-        ' The picker value becomes the folder's last write time, then the picker is reset to Now
-        ' for the next entry.
-        Directory.SetLastWriteTime(FN0009, DateTimePicker1.Value)
-        DateTimePicker1.Value = Now
 
         FN0009 = MainF & "\" & TxtBx2.Text & "\" & _
                             TxtBx1.Text & "\" & _
@@ -334,6 +333,11 @@ Partial Public Class Form1
         If Not Directory.Exists(FN0009 & "\写真") Then
             Directory.CreateDirectory(FN0009 & "\写真")
         End If
+        ' The picker value becomes the folder's last write time, then the picker is reset to Now
+        ' for the next entry. This comes after the info file and the two folders are made, as
+        ' making them would set the folder's time to now.
+        Directory.SetLastWriteTime(FN0009, DateTimePicker1.Value)
+        DateTimePicker1.Value = Now
 
         MainNo = 1
         ' Only the first category whose folder name equals TxtBx2.Text is refreshed. A name

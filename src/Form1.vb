@@ -70,8 +70,9 @@ Partial Public Class Form1
                     For Each d In di
                         ' Each key joins the date text and the folder name, so one string sort
                         ' orders by either field. The display code below cuts the two parts apart
-                        ' again at fixed offsets.
-                        k(ln1) = CStr(d.LastWriteTime)
+                        ' again at fixed offsets. The hour is written with two digits, so that
+                        ' the date text sorts in date order.
+                        k(ln1) = d.LastWriteTime.ToString("yyyy/MM/dd HH:mm:ss")
                         ' The second part must start at index 20. A 19-character date gets one
                         ' space and an 18-character date gets two. The cuts below assume one of
                         ' these two lengths.
@@ -441,7 +442,8 @@ Partial Public Class Form1
         Dim fp As String = System.IO.Directory.GetCurrentDirectory() & "\設定.txt"
         Dim SoO As Integer
 
-        Dim sr As New IO.StreamReader(fp, System.Text.Encoding.Default)
+        ' The file is read whole and closed at once, so it is not left open if a line below throws.
+        Dim sr As New IO.StringReader(IO.File.ReadAllText(fp, System.Text.Encoding.Default))
         st = sr.ReadLine()
 
         ' An empty line ends reading just as end of file does, because in a VB comparison an empty
@@ -450,61 +452,61 @@ Partial Public Class Form1
 
             ' Each key is matched on its exact character count, and its value starts one past
             ' that, skipping the ":" separator. For example, "メインフォルダ" is 7 characters, so its
-            ' value starts at index 8. A line shorter than a key length tried before its own match
-            ' makes Substring throw, and every line is tried at length 7 first.
-            If st.Substring(0, 7) = "メインフォルダ" Then
+            ' value starts at index 8. Left takes a line shorter than the count whole, so a short
+            ' line, such as a key with an empty value, just fails the longer keys tried before its own.
+            If Strings.Left(st, 7) = "メインフォルダ" Then
                 MainF = st.Substring(8)
                 TextBox3101.Text = MainF
-            ElseIf st.Substring(0, 7) = "サブフォルダ1" Then
+            ElseIf Strings.Left(st, 7) = "サブフォルダ1" Then
                 SubF01 = st.Substring(8)
-            ElseIf st.Substring(0, 7) = "サブフォルダ2" Then
+            ElseIf Strings.Left(st, 7) = "サブフォルダ2" Then
                 SubF02 = st.Substring(8)
-            ElseIf st.Substring(0, 7) = "サブフォルダ3" Then
+            ElseIf Strings.Left(st, 7) = "サブフォルダ3" Then
                 SubF03 = st.Substring(8)
-            ElseIf st.Substring(0, 7) = "サブフォルダ4" Then
+            ElseIf Strings.Left(st, 7) = "サブフォルダ4" Then
                 SubF04 = st.Substring(8)
-            ElseIf st.Substring(0, 7) = "サブフォルダ5" Then
+            ElseIf Strings.Left(st, 7) = "サブフォルダ5" Then
                 SubF05 = st.Substring(8)
 
-            ElseIf st.Substring(0, 7) = "バックアップ先" Then
+            ElseIf Strings.Left(st, 7) = "バックアップ先" Then
                 TextBox3102.Text = st.Substring(8)
 
-            ElseIf st.Substring(0, 6) = "書類ボタン1" Then
+            ElseIf Strings.Left(st, 6) = "書類ボタン1" Then
                 TextBox3103.Text = st.Substring(7)
-            ElseIf st.Substring(0, 8) = "書類1のファイル" Then
+            ElseIf Strings.Left(st, 8) = "書類1のファイル" Then
                 TextBox3104.Text = st.Substring(9)
-            ElseIf st.Substring(0, 6) = "書類ボタン2" Then
+            ElseIf Strings.Left(st, 6) = "書類ボタン2" Then
                 TextBox3105.Text = st.Substring(7)
-            ElseIf st.Substring(0, 8) = "書類2のファイル" Then
+            ElseIf Strings.Left(st, 8) = "書類2のファイル" Then
                 TextBox3106.Text = st.Substring(9)
-            ElseIf st.Substring(0, 6) = "書類ボタン3" Then
+            ElseIf Strings.Left(st, 6) = "書類ボタン3" Then
                 TextBox3107.Text = st.Substring(7)
-            ElseIf st.Substring(0, 8) = "書類3のファイル" Then
+            ElseIf Strings.Left(st, 8) = "書類3のファイル" Then
                 TextBox3108.Text = st.Substring(9)
-            ElseIf st.Substring(0, 6) = "書類ボタン4" Then
+            ElseIf Strings.Left(st, 6) = "書類ボタン4" Then
                 TextBox3109.Text = st.Substring(7)
-            ElseIf st.Substring(0, 8) = "書類4のファイル" Then
+            ElseIf Strings.Left(st, 8) = "書類4のファイル" Then
                 TextBox3110.Text = st.Substring(9)
-            ElseIf st.Substring(0, 6) = "書類ボタン5" Then
+            ElseIf Strings.Left(st, 6) = "書類ボタン5" Then
                 TextBox3111.Text = st.Substring(7)
-            ElseIf st.Substring(0, 8) = "書類5のファイル" Then
+            ElseIf Strings.Left(st, 8) = "書類5のファイル" Then
                 TextBox3112.Text = st.Substring(9)
-            ElseIf st.Substring(0, 6) = "書類ボタン6" Then
+            ElseIf Strings.Left(st, 6) = "書類ボタン6" Then
                 TextBox3113.Text = st.Substring(7)
-            ElseIf st.Substring(0, 8) = "書類6のファイル" Then
+            ElseIf Strings.Left(st, 8) = "書類6のファイル" Then
                 TextBox3114.Text = st.Substring(9)
-            ElseIf st.Substring(0, 6) = "書類ボタン7" Then
+            ElseIf Strings.Left(st, 6) = "書類ボタン7" Then
                 TextBox3115.Text = st.Substring(7)
-            ElseIf st.Substring(0, 8) = "書類7のファイル" Then
+            ElseIf Strings.Left(st, 8) = "書類7のファイル" Then
                 TextBox3116.Text = st.Substring(9)
-            ElseIf st.Substring(0, 8) = "書類8のフォルダ" Then
+            ElseIf Strings.Left(st, 8) = "書類8のフォルダ" Then
                 TextBox3118.Text = st.Substring(9)
-            ElseIf st.Substring(0, 5) = "地図サイト" Then
+            ElseIf Strings.Left(st, 5) = "地図サイト" Then
                 TextBox3124.Text = st.Substring(6)
-            ElseIf st.Substring(0, 6) = "ソフト表示名" Then
+            ElseIf Strings.Left(st, 6) = "ソフト表示名" Then
                 TextBox3125.Text = st.Substring(7)
                 Me.Text = st.Substring(7)
-            ElseIf st.Substring(0, 9) = "顧客リストの並び順" Then
+            ElseIf Strings.Left(st, 9) = "顧客リストの並び順" Then
                 ' The text is converted to Integer implicitly, so a value that is not a number
                 ' throws. If this key is absent, SoO stays 0 and date order is chosen.
                 SoO = st.Substring(10)

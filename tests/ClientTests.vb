@@ -19,8 +19,7 @@ Public Class ClientTests
             Assert.True(f.atesaki.Visible)
             Assert.Equal({"田中商店", "取引先", "東京都千代田区1-1", "03-1111-2222", "03-1111-3333", "http://maps.example/tanaka"},
                          {f.TextBox201.Text, f.TextBox202.Text, f.TextBox203.Text, f.TextBox204.Text, f.TextBox205.Text, f.TextBox207.Text})
-            Assert.StartsWith("月末締め", f.TextBox206.Text)
-            Assert.Contains("翌月払い", f.TextBox206.Text)
+            Assert.Equal("月末締め" & vbCrLf & "翌月払い", f.TextBox206.Text)
             Assert.Equal(#3/4/2024 10:20:30 AM#, f.DateTimePicker1.Value)
             Assert.Equal("見積書.xlsx", f.ListView1.Items(0).Text)
             Assert.Equal("店舗.jpg", f.ListView2.Items(0).Text)
@@ -51,6 +50,25 @@ Public Class ClientTests
             Assert.Equal(#5/6/2024 11:00:00 AM#, Directory.GetLastWriteTime(renamed))
             Assert.Equal("田中物産", f.Label101.Text)
             Assert.True(f.sentaku.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EditClient_AFolderWithoutInfoKeepsTheChosenDateAndItsNoteComesBackAsSaved()
+        Using o As New Office("顧客")
+            Dim folder As String = o.Client("顧客", "山田", #3/1/2024 10:00:00 AM#)
+            Dim f = o.Start()
+            Office.Click(f.Label101)
+            f.TextBox206.Text = "現金払い"
+            f.CheckBox1.Checked = True
+            f.DateTimePicker1.Value = #5/6/2024 11:00:00 AM#
+            Using New Answers("Yes")
+                Office.Click(f.Button1)
+            End Using
+            Assert.Equal(#5/6/2024 11:00:00 AM#, Directory.GetLastWriteTime(folder))
+
+            Office.Click(f.Label101)
+            Assert.Equal("現金払い", f.TextBox206.Text)
         End Using
     End Sub
 

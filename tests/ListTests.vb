@@ -35,10 +35,11 @@ Public Class ListTests
         Using o As New Office("顧客", "", "", "", "取引先")
             o.Client("顧客", "あおい", #1/2/2024 10:00:00 AM#)
             o.Client("顧客", "いずみ", #1/3/2024 10:00:00 AM#)
+            o.Client("顧客", "うえの", #1/3/2024 9:00:00 AM#)
             o.Client("取引先", "かわな", #1/2/2024 10:00:00 AM#)
             o.Client("取引先", "きくち", #1/3/2024 10:00:00 AM#)
             Dim f = o.Start()
-            Assert.Equal({"いずみ", "あおい", "きくち"}, {f.Label101.Text, f.Label102.Text, f.Label5101.Text})
+            Assert.Equal({"いずみ", "うえの", "あおい", "きくち"}, {f.Label101.Text, f.Label102.Text, f.Label103.Text, f.Label5101.Text})
 
             f.RadioButton2.Checked = True
             Assert.Equal({"あおい", "いずみ", "かわな"}, {f.Label101.Text, f.Label102.Text, f.Label5101.Text})

@@ -75,6 +75,15 @@ Public Class SettingsTests
             Assert.Equal({o.Main, o.Root, "一", "二", "三", "四", "五"},
                          {f.TextBox3101.Text, f.TextBox3118.Text, f.TextBox3119.Text, f.TextBox3120.Text, f.TextBox3121.Text, f.TextBox3122.Text, f.TextBox3123.Text})
             Assert.True(f.RadioButton2.Checked)
+
+            ' Cleared boxes are saved as short lines and come back as their defaults.
+            Office.Click(f.Button204)
+            f.TextBox3105.Text = ""
+            f.TextBox3124.Text = ""
+            f.TextBox3125.Text = ""
+            Office.Click(f.Button1)
+            f = o.Start()
+            Assert.Equal({"書類2", "http://maps.google.co.jp/maps?hl=ja&tab=wl", "IXBEVIK"}, {f.TextBox3105.Text, f.TextBox3124.Text, f.TextBox3125.Text})
         End Using
     End Sub
 
