@@ -100,9 +100,6 @@ Partial Public Class Form1
         ' previous values.
         If Not Directory.Exists(MainF & "\" & Titlsub) Then Exit Sub
 
-        Dim Tx001 As Integer = 0
-        Dim FN001 As Integer = 0
-        Dim dr(7) As String
         Dim line As String
 
         Dim F400000 As String = Nothing
@@ -383,7 +380,6 @@ Partial Public Class Form1
     Private Sub リストビュー()
 
         Dim dt002 As IO.DirectoryInfo
-        Dim dr(7) As String
         Dim TxPS001 As String
 
         'リストビュークリア
@@ -648,7 +644,6 @@ Partial Public Class Form1
     Private Sub 書類表示(ByVal Fname1 As String)
 
         Dim Fname2 As String
-        Dim Extxt As Integer
 
         '通常書類選択
         If Not TextBox201.Text = "" Then
@@ -677,7 +672,6 @@ Partial Public Class Form1
 
         End If
 
-        Extxt = -1
         If Fname1 = "" Then Exit Sub
         If Not File.Exists(Fname1) Then
             MessageBox.Show("指定されたファイルはありませんでした。設定しなおしてください。", "お知らせ", MessageBoxButtons.OK)
@@ -693,7 +687,6 @@ Partial Public Class Form1
         End If
         Dim EXT002 As String = Fname1.Substring((ix001 - 1))
 
-        Extxt = -1
         Dim ix002 As Integer
         ix002 = Math.Max(Fname1.LastIndexOf("\"), Fname1.LastIndexOf("/")) + 1
         ' The base name lies between the last \ or / and the last dot. For C:\t\見積書.xlsx, ix002
@@ -879,11 +872,8 @@ Partial Public Class Form1
     ''' The choices are the names of the folders directly under MainF.
     ''' </summary>
     Private Sub 分類リスト()
-        Dim i1 As Integer = 0
-        Dim i2 As Integer = 0
         Dim di() As System.IO.DirectoryInfo
         Dim di0 As System.IO.DirectoryInfo
-        Dim Dr(7) As String
 
         ComboBox2.Items.Clear()
         di0 = New System.IO.DirectoryInfo(MainF)

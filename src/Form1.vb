@@ -1,7 +1,4 @@
-Imports System.Runtime.InteropServices
-Imports System.Text
 Imports System.IO
-Imports System
 
 
 Partial Public Class Form1
@@ -619,7 +616,6 @@ Partial Public Class Form1
     Private Sub 設定記録()
 
 
-        Dim Kif As String = MainF
         Dim SoO As Integer
 
         If RadioButton1.Checked = True Then
