@@ -3,9 +3,9 @@ Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Public Cltdir As String = Directory.GetCurrentDirectory
+    Public StartDir As String = Directory.GetCurrentDirectory
     Dim MainF As String
-    Dim MainNo As Integer = 1
+    Dim PageNo As Integer = 1
     ''' <summary>
     ''' SubF01 to SubF05 are the five category folder names under MainF, chosen by number in 宛先読込
     ''' and matched by name in 情報記録.
@@ -19,12 +19,12 @@ Partial Public Class Form1
     ''' ch is true while shown fields hold edits not yet saved.
     ''' </summary>
     Dim ch As Boolean
-    Dim ch2 As Boolean = False
+    Dim SaveOnLeave As Boolean = False
     ''' <summary>
-    ''' No3 is 0 when no box is waiting, and 1 to 5 for TextBox3119 to TextBox3123.
+    ''' CategoryBoxNo is 0 when no box is waiting, and 1 to 5 for TextBox3119 to TextBox3123.
     ''' </summary>
-    Dim No3 As Integer
-    Dim txt201 As String
+    Dim CategoryBoxNo As Integer
+    Dim LoadedName As String
 
     Friend WithEvents Label5107 As System.Windows.Forms.Label
     Friend WithEvents Label5106 As System.Windows.Forms.Label
@@ -72,45 +72,43 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Loads a client's info file into the edit panel. tbpg 1 to 5 picks the category folder SubF01
-    ''' to SubF05. The path is MainF\&lt;category&gt;\&lt;name&gt;\&lt;name&gt;_情報.txt.
+    ''' Loads a client's info file into the edit panel. TabNo 1 to 5 picks the category folder
+    ''' SubF01 to SubF05. The path is MainF\&lt;category&gt;\&lt;name&gt;\&lt;name&gt;_情報.txt.
     ''' </summary>
-    Private Sub 宛先読込(ByVal latx As String, ByRef tbpg As Integer)
+    Private Sub 宛先読込(ByVal ClientName As String, ByVal TabNo As Integer)
 
-        Dim Titlsub As String
+        Dim Category As String
 
-        Select Case tbpg
+        Select Case TabNo
             Case 1
-                Titlsub = SubF01
+                Category = SubF01
 
             Case 2
-                Titlsub = SubF02
+                Category = SubF02
 
             Case 3
-                Titlsub = SubF03
+                Category = SubF03
 
             Case 4
-                Titlsub = SubF04
+                Category = SubF04
 
             Case 5
-                Titlsub = SubF05
+                Category = SubF05
 
         End Select
         ' If the category folder is missing, the panel is not shown and the boxes keep their
         ' previous values.
-        If Not Directory.Exists(MainF & "\" & Titlsub) Then Exit Sub
+        If Not Directory.Exists(MainF & "\" & Category) Then Exit Sub
 
         Dim line As String
 
-        Dim F400000 As String = Nothing
-
-        F400000 = MainF & "\" & Titlsub & "\" & latx & "\" & latx & _
+        Dim InfoFile As String = MainF & "\" & Category & "\" & ClientName & "\" & ClientName & _
             "_情報.txt"
 
         ' With no info file, the name comes from the folder name and the other boxes get their
         ' labels as placeholder text.
-        If File.Exists(F400000) = False Then
-            TextBox201.Text = latx
+        If File.Exists(InfoFile) = False Then
+            TextBox201.Text = ClientName
             TextBox203.Text = "住所"
             TextBox204.Text = "電話"
             TextBox205.Text = "ファクス"
@@ -118,7 +116,7 @@ Partial Public Class Form1
             TextBox207.Text = "http://maps.google.co.jp/maps?hl=ja&tab=wl"
         Else
             Dim reader As System.IO.StreamReader
-            reader = New System.IO.StreamReader(F400000, _
+            reader = New System.IO.StreamReader(InfoFile, _
                                                 System.Text.Encoding.Default)
             line = reader.ReadLine
             ' In VB a String equals Nothing when it is empty, so reading stops at end of file and
@@ -167,15 +165,15 @@ Partial Public Class Form1
         End If
         ' TextBox202 and TextBox201 together locate the client folder for the list, folder and
         ' template actions below.
-        TextBox202.Text = Titlsub
+        TextBox202.Text = Category
         リストビュー()
         ' The date picker shows the client folder's last write time. 情報記録 writes the picker value
         ' back onto the folder, so that timestamp serves as the client's stored date.
         DateTimePicker1.Value = IO.Directory.GetLastWriteTime(MainF & "\" & _
-                                                Titlsub & "\" & latx)
+                                                Category & "\" & ClientName)
 
 
-        vsb()
+        パネル非表示()
         ' ch is cleared before the panel is shown. Filling the boxes above raised their
         ' TextChanged handlers, and showing atesaki fires atesaki_VisibleChanged, which would
         ' otherwise offer to save data that was only just loaded.
@@ -185,7 +183,7 @@ Partial Public Class Form1
         ch = False
         ' This is the name as loaded. 情報記録 compares against it to detect a rename, and uses it to
         ' put the name back when the new one clashes.
-        txt201 = TextBox201.Text
+        LoadedName = TextBox201.Text
 
     End Sub
 
@@ -221,7 +219,7 @@ Partial Public Class Form1
     ''' variables unset.
     ''' </summary>
     Private Sub 情報記録(ByVal No As Integer)
-        Dim FN0009 As String
+        Dim SavePath As String
         Dim scw As StreamWriter
         Dim TxtBx1 As TextBox
         Dim TxtBx2 As TextBox
@@ -252,20 +250,20 @@ Partial Public Class Form1
                 TxtBx5 = TextBox0205
                 TxtBx6 = TextBox0206
                 TxtBx7 = TextBox0207
-                txt201 = TextBox0201.Text
+                LoadedName = TextBox0201.Text
 
         End Select
 
-        FN0009 = MainF & "\" & TxtBx2.Text & "\" & _
+        SavePath = MainF & "\" & TxtBx2.Text & "\" & _
                             TxtBx1.Text
 
         ' Not binds before Or. A new client (No = 2) is always checked for an existing folder, and
         ' an edited client is checked only when its name changed.
-        If Not txt201 = TxtBx1.Text Or No = 2 Then
-            If Directory.Exists(FN0009) Then
+        If Not LoadedName = TxtBx1.Text Or No = 2 Then
+            If Directory.Exists(SavePath) Then
                 MessageBox.Show("同じ名称が存在します。別の名称を入力してください…", "お知らせ", MessageBoxButtons.OK)
-                vsb()
-                TxtBx1.Text = txt201
+                パネル非表示()
+                TxtBx1.Text = LoadedName
                 If No = 1 Then
                     atesaki.Visible = True
                 ElseIf No = 2 Then
@@ -275,20 +273,20 @@ Partial Public Class Form1
                 Exit Sub
             Else
                 If No = 1 Then
-                    FN0009 = MainF & "\" & TxtBx2.Text & "\" & _
-                            txt201
+                    SavePath = MainF & "\" & TxtBx2.Text & "\" & _
+                            LoadedName
                     ' RenameDirectory takes only the new name, not a full path.
-                    My.Computer.FileSystem.RenameDirectory(FN0009, _
+                    My.Computer.FileSystem.RenameDirectory(SavePath, _
                                                             TxtBx1.Text)
-                    FN0009 = MainF & "\" & TxtBx2.Text & "\" & _
+                    SavePath = MainF & "\" & TxtBx2.Text & "\" & _
                             TxtBx1.Text
                     ' The info file is renamed too, so that it keeps matching
                     ' "<folder>\<folder>_情報.txt", the path 宛先読込 looks for. The rename is skipped
                     ' when the old folder has no info file.
-                    If File.Exists(FN0009 & "\" & txt201 & _
+                    If File.Exists(SavePath & "\" & LoadedName & _
                         "_情報.txt") Then
-                        My.Computer.FileSystem.RenameFile(FN0009 & "\" & _
-                                      txt201 & "_情報.txt", _
+                        My.Computer.FileSystem.RenameFile(SavePath & "\" & _
+                                      LoadedName & "_情報.txt", _
                                       TxtBx1.Text & "_情報.txt")
 
                     End If
@@ -298,19 +296,19 @@ Partial Public Class Form1
 
         End If
 
-        FN0009 = MainF & "\" & TxtBx2.Text & "\" & _
+        SavePath = MainF & "\" & TxtBx2.Text & "\" & _
                             TxtBx1.Text
-        If Not Directory.Exists(FN0009) Then
-            Directory.CreateDirectory(FN0009)
+        If Not Directory.Exists(SavePath) Then
+            Directory.CreateDirectory(SavePath)
         End If
 
-        FN0009 = MainF & "\" & TxtBx2.Text & "\" & _
+        SavePath = MainF & "\" & TxtBx2.Text & "\" & _
                             TxtBx1.Text & "\" & _
                             TxtBx1.Text & "_情報.txt"
 
         ' The file is overwritten, not appended. It uses the system default encoding, like the
         ' reader in 宛先読込, so that the Japanese keys match on reading.
-        scw = New StreamWriter(FN0009, False, System.Text.Encoding.Default)
+        scw = New StreamWriter(SavePath, False, System.Text.Encoding.Default)
         scw.WriteLine("名称:" & TxtBx1.Text)
         scw.WriteLine("住所:" & TxtBx3.Text)
         scw.WriteLine("電話:" & TxtBx4.Text)
@@ -321,22 +319,22 @@ Partial Public Class Form1
 
         scw.Close()
 
-        FN0009 = MainF & "\" & TxtBx2.Text & "\" & _
+        SavePath = MainF & "\" & TxtBx2.Text & "\" & _
                             TxtBx1.Text
 
-        If Not Directory.Exists(FN0009 & "\書類") Then
-            Directory.CreateDirectory(FN0009 & "\書類")
+        If Not Directory.Exists(SavePath & "\書類") Then
+            Directory.CreateDirectory(SavePath & "\書類")
         End If
-        If Not Directory.Exists(FN0009 & "\写真") Then
-            Directory.CreateDirectory(FN0009 & "\写真")
+        If Not Directory.Exists(SavePath & "\写真") Then
+            Directory.CreateDirectory(SavePath & "\写真")
         End If
         ' The picker value becomes the folder's last write time, then the picker is reset to Now
         ' for the next entry. This comes after the info file and the two folders are made, as
         ' making them would set the folder's time to now.
-        Directory.SetLastWriteTime(FN0009, DateTimePicker1.Value)
+        Directory.SetLastWriteTime(SavePath, DateTimePicker1.Value)
         DateTimePicker1.Value = Now
 
-        MainNo = 1
+        PageNo = 1
         ' Only the first category whose folder name equals TxtBx2.Text is refreshed. A name
         ' matching none refreshes no list.
         Select Case TxtBx2.Text
@@ -358,13 +356,9 @@ Partial Public Class Form1
     ''' and ch is cleared either way.
     ''' </summary>
     Private Sub atesaki_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles atesaki.VisibleChanged
-        Dim dialog0002 As DialogResult
-
         If ch = True Then
 
-            dialog0002 = MessageBox.Show("情報の変更を記録します。よろしいですか？・・・", "お知らせ", MessageBoxButtons.YesNo)
-
-            Select Case dialog0002
+            Select Case MessageBox.Show("情報の変更を記録します。よろしいですか？・・・", "お知らせ", MessageBoxButtons.YesNo)
                 Case DialogResult.Yes
                     情報記録(1)
 
@@ -379,8 +373,8 @@ Partial Public Class Form1
 
     Private Sub リストビュー()
 
-        Dim dt002 As IO.DirectoryInfo
-        Dim TxPS001 As String
+        Dim FolderInfo As IO.DirectoryInfo
+        Dim FolderPath As String
 
         'リストビュークリア
         ListView1.Clear()
@@ -391,19 +385,19 @@ Partial Public Class Form1
         Dim fi As IO.FileInfo
         Dim ff() As IO.FileInfo
 
-        TxPS001 = MainF & "\" & TextBox202.Text & "\" _
+        FolderPath = MainF & "\" & TextBox202.Text & "\" _
                         & TextBox201.Text & "\書類"
-        If Directory.Exists(TxPS001) Then
+        If Directory.Exists(FolderPath) Then
             'カラムヘッダーの設定
             ListView1.Columns.Add("ファイル名", 150)
             ListView1.Columns.Add("date", 152)
             ListView1.Columns.Add("更新日", 160)
 
             'ディレクトリ情報を取得
-            dt002 = New IO.DirectoryInfo(TxPS001)
+            FolderInfo = New IO.DirectoryInfo(FolderPath)
 
             'すべてのファイルの情報を取得
-            ff = dt002.GetFiles()
+            ff = FolderInfo.GetFiles()
 
             'ListViewに一覧を表示
             For Each fi In ff
@@ -420,19 +414,19 @@ Partial Public Class Form1
             ListView1.Sort()
         End If
 
-        TxPS001 = MainF & "\" & TextBox202.Text & "\" _
+        FolderPath = MainF & "\" & TextBox202.Text & "\" _
                         & TextBox201.Text & "\写真"
-        If Directory.Exists(TxPS001) Then
+        If Directory.Exists(FolderPath) Then
             'カラムヘッダーの設定
             ListView2.Columns.Add("ファイル名", 150)
             ListView2.Columns.Add("date", 152)
             ListView2.Columns.Add("更新日", 160)
 
             'ディレクトリ情報を取得
-            dt002 = New IO.DirectoryInfo(TxPS001)
+            FolderInfo = New IO.DirectoryInfo(FolderPath)
 
             'すべてのファイルの情報を取得
-            ff = dt002.GetFiles()
+            ff = FolderInfo.GetFiles()
 
             'ListViewに一覧を表示
             For Each fi In ff
@@ -452,22 +446,19 @@ Partial Public Class Form1
 
     Private Sub Button202_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button202.Click
 
-        Dim dialog0002 As DialogResult
-        Dim TxEx As String
+        Dim FolderPath As String
 
         If Not TextBox201.Text = "" Then
         Else
             MessageBox.Show("任意の名称を入れてください・・・", "お知らせ", MessageBoxButtons.OK)
-            TextBox201.Text = txt201
+            TextBox201.Text = LoadedName
             TextBox201.Focus()
             Exit Sub
         End If
         ' Answering No leaves the edits unsaved and does not open the folder.
         If ch = True Then
 
-            dialog0002 = MessageBox.Show("情報の変更を記録します。よろしいですか？・・・", "お知らせ", MessageBoxButtons.YesNo)
-
-            Select Case dialog0002
+            Select Case MessageBox.Show("情報の変更を記録します。よろしいですか？・・・", "お知らせ", MessageBoxButtons.YesNo)
                 Case DialogResult.Yes
                     情報記録(1)
                     ch = False
@@ -478,34 +469,31 @@ Partial Public Class Form1
             End Select
 
         End If
-        TxEx = MainF & "\" & TextBox202.Text & "\" & _
+        FolderPath = MainF & "\" & TextBox202.Text & "\" & _
             TextBox201.Text & "\書類"
 
-        If Not Directory.Exists(TxEx) Then
-            Directory.CreateDirectory(TxEx)
+        If Not Directory.Exists(FolderPath) Then
+            Directory.CreateDirectory(FolderPath)
         End If
 
         ' The folder is created if missing and then opened through the shell with Process1.
-        Process1.StartInfo.FileName = TxEx
+        Process1.StartInfo.FileName = FolderPath
         Process1.Start()
     End Sub
 
     Private Sub Button203_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button203.Click
-        Dim Dialog0002 As DialogResult
-        Dim TxEx As String
+        Dim FolderPath As String
 
         If Not TextBox201.Text = "" Then
         Else
             MessageBox.Show("任意の名称を入れてください・・・", "お知らせ", MessageBoxButtons.OK)
-            TextBox201.Text = txt201
+            TextBox201.Text = LoadedName
             TextBox201.Focus()
             Exit Sub
         End If
         If ch = True Then
 
-            Dialog0002 = MessageBox.Show("情報の変更を記録します。よろしいですか？・・・", "お知らせ", MessageBoxButtons.YesNo)
-
-            Select Case Dialog0002
+            Select Case MessageBox.Show("情報の変更を記録します。よろしいですか？・・・", "お知らせ", MessageBoxButtons.YesNo)
                 Case DialogResult.Yes
                     情報記録(1)
                     ch = False
@@ -517,33 +505,31 @@ Partial Public Class Form1
 
         End If
         ch = False
-        TxEx = MainF & "\" & TextBox202.Text & "\" & _
+        FolderPath = MainF & "\" & TextBox202.Text & "\" & _
             TextBox201.Text & "\写真"
-        If Not Directory.Exists(TxEx) Then
-            Directory.CreateDirectory(TxEx)
+        If Not Directory.Exists(FolderPath) Then
+            Directory.CreateDirectory(FolderPath)
         End If
-        Process1.StartInfo.FileName = TxEx
+        Process1.StartInfo.FileName = FolderPath
         Process1.Start()
 
     End Sub
 
     Private Sub Button201_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button201.Click
-        Dim URLTXT As String
-        URLTXT = TextBox207.Text
         On Error Resume Next
         ' The address is put on the clipboard before the map page opens. Passing True keeps it
         ' there after the program exits. Errors from either step are skipped.
         Clipboard.SetDataObject(TextBox203.Text, True)
-        Process1.StartInfo.FileName = URLTXT
+        Process1.StartInfo.FileName = TextBox207.Text
         Process1.Start()
     End Sub
 
     ''' <summary>
-    ''' ch2 is cleared first so that shinki_VisibleChanged does not ask a second time when vsb
-    ''' switches panels. Nothing is saved unless a field was edited.
+    ''' SaveOnLeave is cleared first so that shinki_VisibleChanged does not ask a second time when
+    ''' パネル非表示 switches panels. Nothing is saved unless a field was edited.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        ch2 = False
+        SaveOnLeave = False
         If ch = True Then
             If TextBox0201.Text = "" Then
                 MessageBox.Show("任意の名称を入れてください・・・", "お知らせ", MessageBoxButtons.OK)
@@ -552,7 +538,7 @@ Partial Public Class Form1
                 Exit Sub
             End If
             情報記録(2)
-            vsb()
+            パネル非表示()
             sentaku.Visible = True
             ch = False
         End If
@@ -589,12 +575,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub shinki_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shinki.VisibleChanged
-        Dim dialog0008 As DialogResult
-        ' The prompt appears only when there are edits and ch2 was set.
-        If ch = True And ch2 = True Then
-            ch2 = False
-            dialog0008 = MessageBox.Show("データを保存しますか？", "お知らせ", MessageBoxButtons.YesNo)
-            Select Case dialog0008
+        ' The prompt appears only when there are edits and SaveOnLeave was set.
+        If ch = True And SaveOnLeave = True Then
+            SaveOnLeave = False
+            Select Case MessageBox.Show("データを保存しますか？", "お知らせ", MessageBoxButtons.YesNo)
                 Case DialogResult.Yes
                     情報記録(2)
                 Case DialogResult.No
@@ -605,31 +589,31 @@ Partial Public Class Form1
     End Sub
 
     Private Sub settei_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles settei.VisibleChanged
-        ' Settings are saved and all five lists reloaded only when ch2 was set. Otherwise showing
-        ' or hiding settei does nothing.
-        If ch2 = False Then
+        ' Settings are saved and all five lists reloaded only when SaveOnLeave was set. Otherwise
+        ' showing or hiding settei does nothing.
+        If SaveOnLeave = False Then
             Exit Sub
         End If
-        ch2 = False
+        SaveOnLeave = False
 
         設定記録()
         設定読込()
         ch = False
         タブ設定()
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(1, 0)
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(2, 0)
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(3, 0)
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(4, 0)
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(5, 0)
 
         ch = False
@@ -641,15 +625,15 @@ Partial Public Class Form1
     ''' name&gt;_&lt;client&gt;_&lt;yyyyMMddHHmmss&gt;&lt;ext&gt;", opens the copy and refreshes the
     ''' lists. For example, 見積書.xlsx for ClientA becomes 見積書_ClientA_yyyyMMddHHmmss.xlsx.
     ''' </summary>
-    Private Sub 書類表示(ByVal Fname1 As String)
+    Private Sub 書類表示(ByVal SourceFile As String)
 
-        Dim Fname2 As String
+        Dim CopyFile As String
 
         '通常書類選択
         If Not TextBox201.Text = "" Then
         Else
             MessageBox.Show("任意の名称を入れてください・・・", "お知らせ", MessageBoxButtons.OK)
-            TextBox201.Text = txt201
+            TextBox201.Text = LoadedName
             TextBox201.Focus()
             Exit Sub
         End If
@@ -657,10 +641,7 @@ Partial Public Class Form1
         ' cancels the copy.
         If ch = True Then
 
-            Dim dialog0002 As DialogResult
-            dialog0002 = MessageBox.Show("情報の変更を記録します。よろしいですか？・・・", "お知らせ", MessageBoxButtons.YesNo)
-
-            Select Case dialog0002
+            Select Case MessageBox.Show("情報の変更を記録します。よろしいですか？・・・", "お知らせ", MessageBoxButtons.YesNo)
                 Case DialogResult.Yes
                     情報記録(1)
                     ch = False
@@ -672,30 +653,30 @@ Partial Public Class Form1
 
         End If
 
-        If Fname1 = "" Then Exit Sub
-        If Not File.Exists(Fname1) Then
+        If SourceFile = "" Then Exit Sub
+        If Not File.Exists(SourceFile) Then
             MessageBox.Show("指定されたファイルはありませんでした。設定しなおしてください。", "お知らせ", MessageBoxButtons.OK)
             Exit Sub
         End If
-        Dim ix001 As Integer
-        ' LastIndexOf returns -1 when there is no dot, so ix001 = 0 means no extension. EXT002
+        Dim ExtStart As Integer
+        ' LastIndexOf returns -1 when there is no dot, so ExtStart = 0 means no extension. Ext
         ' keeps the dot.
-        ix001 = Fname1.LastIndexOf(".") + 1
-        If ix001 = 0 Then
+        ExtStart = SourceFile.LastIndexOf(".") + 1
+        If ExtStart = 0 Then
             MessageBox.Show("拡張子のないファイルなので開けませんでした。設定しなおしてください。", "お知らせ", MessageBoxButtons.OK)
             Exit Sub
         End If
-        Dim EXT002 As String = Fname1.Substring((ix001 - 1))
+        Dim Ext As String = SourceFile.Substring(ExtStart - 1)
 
-        Dim ix002 As Integer
-        ix002 = Math.Max(Fname1.LastIndexOf("\"), Fname1.LastIndexOf("/")) + 1
-        ' The base name lies between the last \ or / and the last dot. For C:\t\見積書.xlsx, ix002
-        ' = 5 and ix001 = 9, so the length is 3: "見積書".
-        Fname2 = Fname1.Substring(ix002, ix001 - ix002 - 1)
-        Fname2 = MainF & "\" & TextBox202.Text & "\" & _
+        Dim NameStart As Integer
+        NameStart = Math.Max(SourceFile.LastIndexOf("\"), SourceFile.LastIndexOf("/")) + 1
+        ' The base name lies between the last \ or / and the last dot. For C:\t\見積書.xlsx,
+        ' NameStart = 5 and ExtStart = 9, so the length is 3: "見積書".
+        CopyFile = SourceFile.Substring(NameStart, ExtStart - NameStart - 1)
+        CopyFile = MainF & "\" & TextBox202.Text & "\" & _
             TextBox201.Text & "\書類\" & _
-            Fname2 & "_" & TextBox201.Text & "_" & Date.Now.ToString("yyyyMMddHHmmss") & _
-            EXT002
+            CopyFile & "_" & TextBox201.Text & "_" & Date.Now.ToString("yyyyMMddHHmmss") & _
+            Ext
         If Not Directory.Exists(MainF & "\" & TextBox202.Text & "\" & _
             TextBox201.Text & "\書類") Then
             Directory.CreateDirectory(MainF & "\" & TextBox202.Text & "\" & _
@@ -704,9 +685,9 @@ Partial Public Class Form1
         On Error Resume Next
         ' File.Copy does not overwrite. Two copies in the same second share a name, the error is
         ' skipped, and the file already there is opened.
-        File.Copy(Fname1, Fname2)
+        File.Copy(SourceFile, CopyFile)
 
-        Process1.StartInfo.FileName = Fname2
+        Process1.StartInfo.FileName = CopyFile
         Process1.Start()
 
         リストビュー()
@@ -821,51 +802,51 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TextBox3119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3119.Click
-        ' No3 is 0 while the combo is filled and set, so those text changes are not written back
-        ' to any box. It is then set to the box that will receive the choice.
-        No3 = 0
+        ' CategoryBoxNo is 0 while the combo is filled and set, so those text changes are not
+        ' written back to any box. It is then set to the box that will receive the choice.
+        CategoryBoxNo = 0
         分類リスト()
         ' The combo is placed over the clicked box.
         ComboBox2.Location = New Point(122, 253)
         ComboBox2.Text = TextBox3119.Text
         ComboBox2.Visible = True
-        No3 = 1
+        CategoryBoxNo = 1
     End Sub
 
     Private Sub TextBox3120_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3120.Click
-        No3 = 0
+        CategoryBoxNo = 0
         分類リスト()
         ComboBox2.Location = New Point(264, 253)
         ComboBox2.Text = TextBox3120.Text
         ComboBox2.Visible = True
-        No3 = 2
+        CategoryBoxNo = 2
     End Sub
 
     Private Sub TextBox3121_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3121.Click
-        No3 = 0
+        CategoryBoxNo = 0
         分類リスト()
         ComboBox2.Location = New Point(400, 253)
         ComboBox2.Text = TextBox3121.Text
         ComboBox2.Visible = True
-        No3 = 3
+        CategoryBoxNo = 3
     End Sub
 
     Private Sub TextBox3122_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3122.Click
-        No3 = 0
+        CategoryBoxNo = 0
         分類リスト()
         ComboBox2.Location = New Point(122, 280)
         ComboBox2.Text = TextBox3122.Text
         ComboBox2.Visible = True
-        No3 = 4
+        CategoryBoxNo = 4
     End Sub
 
     Private Sub TextBox3123_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3123.Click
-        No3 = 0
+        CategoryBoxNo = 0
         分類リスト()
         ComboBox2.Location = New Point(264, 280)
         ComboBox2.Text = TextBox3123.Text
         ComboBox2.Visible = True
-        No3 = 5
+        CategoryBoxNo = 5
     End Sub
 
     ''' <summary>
@@ -888,11 +869,11 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Writes the choice into the box chosen by No3, then resets No3 and hides the combo, so later
-    ''' text changes do nothing.
+    ''' Writes the choice into the box chosen by CategoryBoxNo, then resets CategoryBoxNo and hides
+    ''' the combo, so later text changes do nothing.
     ''' </summary>
     Private Sub ComboBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.TextChanged
-        Select Case No3
+        Select Case CategoryBoxNo
             Case 1
                 TextBox3119.Text = ComboBox2.Text
             Case 2
@@ -905,49 +886,49 @@ Partial Public Class Form1
                 TextBox3123.Text = ComboBox2.Text
 
         End Select
-        No3 = 0
+        CategoryBoxNo = 0
         ComboBox2.Visible = False
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
-        ' MainNo is reset to 1 before each of the five category lists is rebuilt.
-        MainNo = 1
+        ' PageNo is reset to 1 before each of the five category lists is rebuilt.
+        PageNo = 1
         顧客リスト(1, 0)
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(2, 0)
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(3, 0)
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(4, 0)
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(5, 0)
 
-        MainNo = 1
+        PageNo = 1
 
 
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
-        MainNo = 1
+        PageNo = 1
         顧客リスト(1, 1)
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(2, 1)
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(3, 1)
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(4, 1)
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(5, 1)
 
-        MainNo = 1
+        PageNo = 1
 
 
     End Sub
@@ -973,24 +954,24 @@ Partial Public Class Form1
     ''' Nothing happens if the file was removed after the list was built.
     ''' </summary>
     Private Sub ListView1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListView1.MouseDoubleClick
-        Dim TxEX As String
+        Dim FilePath As String
 
-        TxEX = MainF & "\" & TextBox202.Text & "\" & _
+        FilePath = MainF & "\" & TextBox202.Text & "\" & _
             TextBox201.Text & "\書類\" & ListView1.SelectedItems(0).Text
-        If Not File.Exists(TxEX) Then
+        If Not File.Exists(FilePath) Then
             Exit Sub
         End If
         On Error Resume Next
-        Process1.StartInfo.FileName = TxEX
+        Process1.StartInfo.FileName = FilePath
         Process1.Start()
     End Sub
 
     Private Sub ListView2_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListView2.MouseDoubleClick
-        Dim TxEX As String
+        Dim FilePath As String
         On Error Resume Next
-        TxEX = MainF & "\" & TextBox202.Text & "\" & _
+        FilePath = MainF & "\" & TextBox202.Text & "\" & _
             TextBox201.Text & "\写真\" & ListView2.SelectedItems(0).Text
-        Process1.StartInfo.FileName = TxEX
+        Process1.StartInfo.FileName = FilePath
         Process1.Start()
     End Sub
 

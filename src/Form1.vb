@@ -5,12 +5,12 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Fills page MainNo of tab No with up to seven customer folders: names go to l(0) to l(6),
-    ''' modified dates to l(7) to l(13), and "page/total" to l(21). The radio buttons override So,
-    ''' so the So passed in is used only when neither button is checked.
+    ''' Fills page PageNo of tab TabNo with up to seven customer folders: names go to l(0) to l(6),
+    ''' modified dates to l(7) to l(13), and "page/total" to l(21). The radio buttons override
+    ''' ListOrder, so the ListOrder passed in is used only when neither button is checked.
     ''' </summary>
-    Private Sub 顧客リスト(ByVal No As Integer, ByVal So As Integer)
-        Dim wf As String = ""
+    Private Sub 顧客リスト(ByVal TabNo As Integer, ByVal ListOrder As Integer)
+        Dim Category As String = ""
         Dim ln1 As Integer = 0
         Dim ln2 As Integer = 0
         Dim di() As DirectoryInfo
@@ -21,47 +21,47 @@ Partial Public Class Form1
 
         Dim l(22) As Label
         If RadioButton1.Checked = True Then
-            So = 0
+            ListOrder = 0
         ElseIf RadioButton2.Checked = True Then
-            So = 1
+            ListOrder = 1
         End If
 
-        Select Case No
+        Select Case TabNo
             Case 1
-                wf = SubF01
+                Category = SubF01
             Case 2
-                wf = SubF02
+                Category = SubF02
             Case 3
-                wf = SubF03
+                Category = SubF03
             Case 4
-                wf = SubF04
+                Category = SubF04
             Case 5
-                wf = SubF05
+                Category = SubF05
         End Select
 
-        If wf = "" Then Exit Sub
+        If Category = "" Then Exit Sub
 
-        If System.IO.Directory.Exists(MainF & "\" & wf) = False Then
+        If System.IO.Directory.Exists(MainF & "\" & Category) = False Then
             Exit Sub
         Else
 
-            d = New DirectoryInfo(MainF & "\" & wf)
+            d = New DirectoryInfo(MainF & "\" & Category)
             di = d.GetDirectories()
             ln1 = di.Count()
             ' Paging wraps around. A page past the last becomes page 1, and a page below 1 becomes
-            ' the last page. With 15 folders there are (15+6)\7 = 3 pages, so MainNo 4 becomes 1
-            ' and MainNo 0 becomes 3.
-            If (ln1 + 6) \ 7 < MainNo Then
-                MainNo = 1
-            ElseIf MainNo < 1 Then
-                MainNo = (ln1 + 6) \ 7
+            ' the last page. With 15 folders there are (15+6)\7 = 3 pages, so PageNo 4 becomes 1
+            ' and PageNo 0 becomes 3.
+            If (ln1 + 6) \ 7 < PageNo Then
+                PageNo = 1
+            ElseIf PageNo < 1 Then
+                PageNo = (ln1 + 6) \ 7
             End If
 
-            ' With no subfolders this makes an empty array. Nothing is listed, MainNo ends as 0
+            ' With no subfolders this makes an empty array. Nothing is listed, PageNo ends as 0
             ' and the page label reads "0/0ページ".
             ReDim k(ln1 - 1)
 
-            Select Case So
+            Select Case ListOrder
                 Case 0
                     ln1 = 0
                     For Each d In di
@@ -98,7 +98,7 @@ Partial Public Class Form1
             ' Date-first keys are sorted and then reversed to put the newest first. This holds
             ' only while the date text sorts as text in date order, that is, year first and
             ' zero-padded. Name-first keys sort by name, with equal names ordered by date.
-            If So = 0 Then
+            If ListOrder = 0 Then
                 Array.Sort(k)
                 Array.Reverse(k)
             Else
@@ -109,7 +109,7 @@ Partial Public Class Form1
             ' Slots 0 to 6 take names, 7 to 13 take dates, 14 to 20 are only cleared here, and 21
             ' is the page label. Every row is cleared first, so a short last page shows no rows
             ' left from the page shown before.
-            Select Case No
+            Select Case TabNo
                 Case 1
                     l(0) = Label101
                     l(1) = Label102
@@ -335,7 +335,7 @@ Partial Public Class Form1
             ' ln2 counts the entries before this page. Page 3 skips 14 entries and shows entries
             ' 15 to 21.
             ln1 = 0
-            ln2 = MainNo * 7 - 7
+            ln2 = PageNo * 7 - 7
 
             For Each k1 In k
                 ln1 = ln1 + 1
@@ -345,7 +345,7 @@ Partial Public Class Form1
                     Else
                         Select Case ln1 - ln2
                             Case 1
-                                If So = 0 Then
+                                If ListOrder = 0 Then
                                     ' Date-first: the name is everything from index 20, and the
                                     ' date is the first 19 characters. Trim drops the padding
                                     ' space that an 18-character date leaves inside those 19.
@@ -360,7 +360,7 @@ Partial Public Class Form1
                                 End If
 
                             Case 2
-                                If So = 0 Then
+                                If ListOrder = 0 Then
                                     l(1).Text = k1.Substring(20)
                                     l(8).Text = k1.Substring(0, 19).Trim
                                 Else
@@ -368,7 +368,7 @@ Partial Public Class Form1
                                     l(8).Text = k1.Substring(k1.Length - 19).Trim
                                 End If
                             Case 3
-                                If So = 0 Then
+                                If ListOrder = 0 Then
                                     l(2).Text = k1.Substring(20)
                                     l(9).Text = k1.Substring(0, 19).Trim
                                 Else
@@ -376,7 +376,7 @@ Partial Public Class Form1
                                     l(9).Text = k1.Substring(k1.Length - 19).Trim
                                 End If
                             Case 4
-                                If So = 0 Then
+                                If ListOrder = 0 Then
                                     l(3).Text = k1.Substring(20)
                                     l(10).Text = k1.Substring(0, 19).Trim
                                 Else
@@ -384,7 +384,7 @@ Partial Public Class Form1
                                     l(10).Text = k1.Substring(k1.Length - 19).Trim
                                 End If
                             Case 5
-                                If So = 0 Then
+                                If ListOrder = 0 Then
                                     l(4).Text = k1.Substring(20)
                                     l(11).Text = k1.Substring(0, 19).Trim
                                 Else
@@ -392,7 +392,7 @@ Partial Public Class Form1
                                     l(11).Text = k1.Substring(k1.Length - 19).Trim
                                 End If
                             Case 6
-                                If So = 0 Then
+                                If ListOrder = 0 Then
                                     l(5).Text = k1.Substring(20)
                                     l(12).Text = k1.Substring(0, 19).Trim
                                 Else
@@ -400,7 +400,7 @@ Partial Public Class Form1
                                     l(12).Text = k1.Substring(k1.Length - 19).Trim
                                 End If
                             Case 7
-                                If So = 0 Then
+                                If ListOrder = 0 Then
                                     l(6).Text = k1.Substring(20)
                                     l(13).Text = k1.Substring(0, 19).Trim
                                 Else
@@ -415,17 +415,17 @@ Partial Public Class Form1
                 End If
             Next k1
 
-            ' MainNo is recomputed as the page holding the last entry shown, that is, ln1 rounded
+            ' PageNo is recomputed as the page holding the last entry shown, that is, ln1 rounded
             ' up to a multiple of seven. For example, page 3 of 17 entries stops at ln1 = 17,
             ' giving 17\7+1 = 3, and a full page 2 stops at 14, giving 2.
             If ln1 Mod 7 = 0 Then
-                MainNo = ln1 \ 7
+                PageNo = ln1 \ 7
             Else
-                MainNo = ln1 \ 7 + 1
+                PageNo = ln1 \ 7 + 1
             End If
             ' The page buttons read the number before "/" back from this text, so the
             ' "current/total" format must stay.
-            l(21).Text = MainNo & "/" & ((k.Count + 6) \ 7) & "ページ"
+            l(21).Text = PageNo & "/" & ((k.Count + 6) \ 7) & "ページ"
 
         End If
     End Sub
@@ -437,7 +437,7 @@ Partial Public Class Form1
     Private Sub 設定読込()
         Dim st As String
         Dim fp As String = System.IO.Directory.GetCurrentDirectory() & "\設定.txt"
-        Dim SoO As Integer
+        Dim ListOrder As Integer
 
         ' The file is read whole and closed at once, so it is not left open if a line below throws.
         Dim sr As New IO.StringReader(IO.File.ReadAllText(fp, System.Text.Encoding.Default))
@@ -505,8 +505,8 @@ Partial Public Class Form1
                 Me.Text = st.Substring(7)
             ElseIf Strings.Left(st, 9) = "顧客リストの並び順" Then
                 ' The text is converted to Integer implicitly, so a value that is not a number
-                ' throws. If this key is absent, SoO stays 0 and date order is chosen.
-                SoO = st.Substring(10)
+                ' throws. If this key is absent, ListOrder stays 0 and date order is chosen.
+                ListOrder = st.Substring(10)
             End If
 
 
@@ -515,9 +515,9 @@ Partial Public Class Form1
         End While
         sr.Close()
 
-        If SoO = 0 Then
+        If ListOrder = 0 Then
             RadioButton1.Checked = True
-        ElseIf SoO = 1 Then
+        ElseIf ListOrder = 1 Then
             RadioButton2.Checked = True
         End If
 
@@ -616,17 +616,17 @@ Partial Public Class Form1
     Private Sub 設定記録()
 
 
-        Dim SoO As Integer
+        Dim ListOrder As Integer
 
         If RadioButton1.Checked = True Then
-            SoO = 0
+            ListOrder = 0
         ElseIf RadioButton2.Checked = True Then
-            SoO = 1
+            ListOrder = 1
         End If
 
-        ' The file is written relative to Cltdir, while 設定読込 reads from whatever the current
+        ' The file is written relative to StartDir, while 設定読込 reads from whatever the current
         ' directory is. After this call both refer to the same file.
-        System.IO.Directory.SetCurrentDirectory(Cltdir)
+        System.IO.Directory.SetCurrentDirectory(StartDir)
         Dim sw As New IO.StreamWriter("設定.txt", False, System.Text.Encoding.Default)
         sw.WriteLine("メインフォルダ:" & TextBox3101.Text)
         sw.WriteLine("サブフォルダ1:" & TextBox3119.Text)
@@ -653,7 +653,7 @@ Partial Public Class Form1
         sw.WriteLine("地図サイト:" & TextBox3124.Text)
         sw.WriteLine("ソフト表示名:" & TextBox3125.Text)
         ' 0 means date order and 1 means name order. 0 is written when neither button is checked.
-        sw.WriteLine("顧客リストの並び順:" & SoO)
+        sw.WriteLine("顧客リストの並び順:" & ListOrder)
 
         ' This blank line is where the reader stops.
         sw.WriteLine()
@@ -675,26 +675,26 @@ Partial Public Class Form1
         設定読込()
         タブ設定()
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(1, 0)
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(2, 0)
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(3, 0)
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(4, 0)
 
-        MainNo = 1
+        PageNo = 1
         顧客リスト(5, 0)
     End Sub
 
     ''' <summary>
     ''' Hides the four panels, so the caller shows the one it wants.
     ''' </summary>
-    Private Sub vsb()
+    Private Sub パネル非表示()
         atesaki.Visible = False
         sentaku.Visible = False
         shinki.Visible = False
@@ -702,46 +702,47 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        vsb()
+        パネル非表示()
         sentaku.Visible = True
         Label2.Text = "書類の宛先を選んでください。ない場合は新規登録してください。"
     End Sub
 
     ''' <summary>
-    ''' The categories that are set are offered, the one of the tab shown chosen. ch2 is set after
-    ''' the panel is shown, so only leaving it with edits asks to save.
+    ''' The categories that are set are offered, the one of the tab shown chosen. SaveOnLeave is set
+    ''' after the panel is shown, so only leaving it with edits asks to save.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        vsb()
+        パネル非表示()
         ComboBox1.Items.Clear()
         For Each s As String In New String() {SubF01, SubF02, SubF03, SubF04, SubF05}
             If s <> "" Then ComboBox1.Items.Add(s)
         Next
         ComboBox1.Text = TabControl1.SelectedTab.Text
         shinki.Visible = True
-        ch2 = True
+        SaveOnLeave = True
     End Sub
 
     ''' <summary>
-    ''' ch2 makes settei_VisibleChanged save and reload the settings when another screen is chosen.
+    ''' SaveOnLeave makes settei_VisibleChanged save and reload the settings when another screen is
+    ''' chosen.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click, Button204.Click
-        vsb()
+        パネル非表示()
         settei.Visible = True
-        ch2 = True
+        SaveOnLeave = True
     End Sub
 
 
     Private Sub Labeltugi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labeltugi.Click
         ' Next page is one past the number shown in lp01, and 顧客リスト wraps a page past the last
         ' back to 1. lp01 must already hold a "/" for IndexOf to give a valid length.
-        MainNo = CDbl(lp01.Text.Substring(0, lp01.Text.IndexOf("/"))) + 1
+        PageNo = CDbl(lp01.Text.Substring(0, lp01.Text.IndexOf("/"))) + 1
         顧客リスト(1, 0)
     End Sub
 
     Private Sub Labelmae_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labelmae.Click
         ' Previous page. Going below page 1 gives 0, which 顧客リスト turns into the last page.
-        MainNo = CDbl(lp01.Text.Substring(0, lp01.Text.IndexOf("/"))) - 1
+        PageNo = CDbl(lp01.Text.Substring(0, lp01.Text.IndexOf("/"))) - 1
         顧客リスト(1, 0)
     End Sub
 
@@ -749,38 +750,38 @@ Partial Public Class Form1
     ''' Same paging as tab 1, reading this tab's own page label and passing its tab number.
     ''' </summary>
     Private Sub Label2401_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2401.Click
-        MainNo = CDbl(lp02.Text.Substring(0, lp02.Text.IndexOf("/"))) - 1
+        PageNo = CDbl(lp02.Text.Substring(0, lp02.Text.IndexOf("/"))) - 1
         顧客リスト(2, 0)
     End Sub
     Private Sub Label2403_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2403.Click
-        MainNo = CDbl(lp02.Text.Substring(0, lp02.Text.IndexOf("/"))) + 1
+        PageNo = CDbl(lp02.Text.Substring(0, lp02.Text.IndexOf("/"))) + 1
         顧客リスト(2, 0)
     End Sub
 
     Private Sub Label3401_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3401.Click
-        MainNo = CDbl(lp03.Text.Substring(0, lp03.Text.IndexOf("/"))) - 1
+        PageNo = CDbl(lp03.Text.Substring(0, lp03.Text.IndexOf("/"))) - 1
         顧客リスト(3, 0)
     End Sub
     Private Sub Label3403_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3403.Click
-        MainNo = CDbl(lp03.Text.Substring(0, lp03.Text.IndexOf("/"))) + 1
+        PageNo = CDbl(lp03.Text.Substring(0, lp03.Text.IndexOf("/"))) + 1
         顧客リスト(3, 0)
     End Sub
 
     Private Sub Label4401_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4401.Click
-        MainNo = CDbl(lp04.Text.Substring(0, lp04.Text.IndexOf("/"))) - 1
+        PageNo = CDbl(lp04.Text.Substring(0, lp04.Text.IndexOf("/"))) - 1
         顧客リスト(4, 0)
     End Sub
     Private Sub Label4403_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4403.Click
-        MainNo = CDbl(lp04.Text.Substring(0, lp04.Text.IndexOf("/"))) + 1
+        PageNo = CDbl(lp04.Text.Substring(0, lp04.Text.IndexOf("/"))) + 1
         顧客リスト(4, 0)
     End Sub
 
     Private Sub Label5401_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5401.Click
-        MainNo = CDbl(lp05.Text.Substring(0, lp05.Text.IndexOf("/"))) - 1
+        PageNo = CDbl(lp05.Text.Substring(0, lp05.Text.IndexOf("/"))) - 1
         顧客リスト(5, 0)
     End Sub
     Private Sub Label5403_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5403.Click
-        MainNo = CDbl(lp05.Text.Substring(0, lp05.Text.IndexOf("/"))) + 1
+        PageNo = CDbl(lp05.Text.Substring(0, lp05.Text.IndexOf("/"))) + 1
         顧客リスト(5, 0)
     End Sub
 
