@@ -221,65 +221,65 @@ Partial Public Class Form1
     Private Sub 情報記録(ByVal No As Integer)
         Dim SavePath As String
         Dim scw As StreamWriter
-        Dim TxtBx1 As TextBox
-        Dim TxtBx2 As TextBox
-        Dim TxtBx3 As TextBox
-        Dim TxtBx4 As TextBox
-        Dim TxtBx5 As TextBox
-        Dim TxtBx6 As TextBox
-        Dim TxtBx7 As TextBox
+        Dim NameBox As TextBox
+        Dim CategoryBox As TextBox
+        Dim AddressBox As TextBox
+        Dim PhoneBox As TextBox
+        Dim FaxBox As TextBox
+        Dim NoteBox As TextBox
+        Dim MapBox As TextBox
 
         Select Case No
             Case 1
-                TxtBx1 = TextBox201
-                TxtBx2 = TextBox202
-                TxtBx3 = TextBox203
-                TxtBx4 = TextBox204
-                TxtBx5 = TextBox205
-                TxtBx6 = TextBox206
-                TxtBx7 = TextBox207
+                NameBox = TextBox201
+                CategoryBox = TextBox202
+                AddressBox = TextBox203
+                PhoneBox = TextBox204
+                FaxBox = TextBox205
+                NoteBox = TextBox206
+                MapBox = TextBox207
 
             Case 2
-                TxtBx1 = TextBox0201
+                NameBox = TextBox0201
                 ' The chosen category is copied into TextBox202, so both modes build the path from
-                ' TxtBx2.
+                ' CategoryBox.
                 TextBox202.Text = ComboBox1.Text
-                TxtBx2 = TextBox202
-                TxtBx3 = TextBox0203
-                TxtBx4 = TextBox0204
-                TxtBx5 = TextBox0205
-                TxtBx6 = TextBox0206
-                TxtBx7 = TextBox0207
+                CategoryBox = TextBox202
+                AddressBox = TextBox0203
+                PhoneBox = TextBox0204
+                FaxBox = TextBox0205
+                NoteBox = TextBox0206
+                MapBox = TextBox0207
                 LoadedName = TextBox0201.Text
 
         End Select
 
-        SavePath = MainF & "\" & TxtBx2.Text & "\" & _
-                            TxtBx1.Text
+        SavePath = MainF & "\" & CategoryBox.Text & "\" & _
+                            NameBox.Text
 
         ' Not binds before Or. A new client (No = 2) is always checked for an existing folder, and
         ' an edited client is checked only when its name changed.
-        If Not LoadedName = TxtBx1.Text Or No = 2 Then
+        If Not LoadedName = NameBox.Text Or No = 2 Then
             If Directory.Exists(SavePath) Then
                 MessageBox.Show("同じ名称が存在します。別の名称を入力してください…", "お知らせ", MessageBoxButtons.OK)
                 パネル非表示()
-                TxtBx1.Text = LoadedName
+                NameBox.Text = LoadedName
                 If No = 1 Then
                     atesaki.Visible = True
                 ElseIf No = 2 Then
                     shinki.Visible = True
                 End If
-                TxtBx1.Focus()
+                NameBox.Focus()
                 Exit Sub
             Else
                 If No = 1 Then
-                    SavePath = MainF & "\" & TxtBx2.Text & "\" & _
+                    SavePath = MainF & "\" & CategoryBox.Text & "\" & _
                             LoadedName
                     ' RenameDirectory takes only the new name, not a full path.
                     My.Computer.FileSystem.RenameDirectory(SavePath, _
-                                                            TxtBx1.Text)
-                    SavePath = MainF & "\" & TxtBx2.Text & "\" & _
-                            TxtBx1.Text
+                                                            NameBox.Text)
+                    SavePath = MainF & "\" & CategoryBox.Text & "\" & _
+                            NameBox.Text
                     ' The info file is renamed too, so that it keeps matching
                     ' "<folder>\<folder>_情報.txt", the path 宛先読込 looks for. The rename is skipped
                     ' when the old folder has no info file.
@@ -287,7 +287,7 @@ Partial Public Class Form1
                         "_情報.txt") Then
                         My.Computer.FileSystem.RenameFile(SavePath & "\" & _
                                       LoadedName & "_情報.txt", _
-                                      TxtBx1.Text & "_情報.txt")
+                                      NameBox.Text & "_情報.txt")
 
                     End If
 
@@ -296,31 +296,31 @@ Partial Public Class Form1
 
         End If
 
-        SavePath = MainF & "\" & TxtBx2.Text & "\" & _
-                            TxtBx1.Text
+        SavePath = MainF & "\" & CategoryBox.Text & "\" & _
+                            NameBox.Text
         If Not Directory.Exists(SavePath) Then
             Directory.CreateDirectory(SavePath)
         End If
 
-        SavePath = MainF & "\" & TxtBx2.Text & "\" & _
-                            TxtBx1.Text & "\" & _
-                            TxtBx1.Text & "_情報.txt"
+        SavePath = MainF & "\" & CategoryBox.Text & "\" & _
+                            NameBox.Text & "\" & _
+                            NameBox.Text & "_情報.txt"
 
         ' The file is overwritten, not appended. It uses the system default encoding, like the
         ' reader in 宛先読込, so that the Japanese keys match on reading.
         scw = New StreamWriter(SavePath, False, System.Text.Encoding.Default)
-        scw.WriteLine("名称:" & TxtBx1.Text)
-        scw.WriteLine("住所:" & TxtBx3.Text)
-        scw.WriteLine("電話:" & TxtBx4.Text)
-        scw.WriteLine("ファクス:" & TxtBx5.Text)
-        scw.WriteLine("地図:" & TxtBx7.Text)
+        scw.WriteLine("名称:" & NameBox.Text)
+        scw.WriteLine("住所:" & AddressBox.Text)
+        scw.WriteLine("電話:" & PhoneBox.Text)
+        scw.WriteLine("ファクス:" & FaxBox.Text)
+        scw.WriteLine("地図:" & MapBox.Text)
         ' 備考 must stay the last line because the reader takes the rest of the file as the note.
-        scw.WriteLine("備考:" & TxtBx6.Text)
+        scw.WriteLine("備考:" & NoteBox.Text)
 
         scw.Close()
 
-        SavePath = MainF & "\" & TxtBx2.Text & "\" & _
-                            TxtBx1.Text
+        SavePath = MainF & "\" & CategoryBox.Text & "\" & _
+                            NameBox.Text
 
         If Not Directory.Exists(SavePath & "\書類") Then
             Directory.CreateDirectory(SavePath & "\書類")
@@ -335,9 +335,9 @@ Partial Public Class Form1
         DateTimePicker1.Value = Now
 
         PageNo = 1
-        ' Only the first category whose folder name equals TxtBx2.Text is refreshed. A name
+        ' Only the first category whose folder name equals CategoryBox.Text is refreshed. A name
         ' matching none refreshes no list.
-        Select Case TxtBx2.Text
+        Select Case CategoryBox.Text
             Case SubF01
                 顧客リスト(1, 0)
             Case SubF02
@@ -448,8 +448,7 @@ Partial Public Class Form1
 
         Dim FolderPath As String
 
-        If Not TextBox201.Text = "" Then
-        Else
+        If TextBox201.Text = "" Then
             MessageBox.Show("任意の名称を入れてください・・・", "お知らせ", MessageBoxButtons.OK)
             TextBox201.Text = LoadedName
             TextBox201.Focus()
@@ -484,8 +483,7 @@ Partial Public Class Form1
     Private Sub Button203_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button203.Click
         Dim FolderPath As String
 
-        If Not TextBox201.Text = "" Then
-        Else
+        If TextBox201.Text = "" Then
             MessageBox.Show("任意の名称を入れてください・・・", "お知らせ", MessageBoxButtons.OK)
             TextBox201.Text = LoadedName
             TextBox201.Focus()
@@ -630,8 +628,7 @@ Partial Public Class Form1
         Dim CopyFile As String
 
         '通常書類選択
-        If Not TextBox201.Text = "" Then
-        Else
+        If TextBox201.Text = "" Then
             MessageBox.Show("任意の名称を入れてください・・・", "お知らせ", MessageBoxButtons.OK)
             TextBox201.Text = LoadedName
             TextBox201.Focus()
